@@ -1,0 +1,40 @@
+Imports System.Windows.Forms
+
+Public Class DBNumberPicker
+    Inherits NumericUpDown
+    Private _isNull As Boolean
+    Private _flagging As Boolean
+
+    Private Sub SetDBValue(ByVal val As Object)
+        ' Setting MyBase.Value raises ValueChanged, which calls back into this method. The flag
+        ' stops that nested call.
+        If _flagging Then Exit Sub
+        _flagging = True
+        If IsDBNull(val) OrElse IsNothing(val) Then
+            _isNull = True
+            ' A blank value shows as 0. This throws ArgumentOutOfRangeException if 0 lies outside
+            ' Minimum..Maximum.
+            MyBase.Value = 0
+        ElseIf IsNumeric(val) Then
+            _isNull = False
+            ' Non-numeric input leaves the state unchanged. Unlike the date picker, bindings are
+            ' not written here.
+            MyBase.Value = CType(val, Decimal)
+        End If
+        _flagging = False
+    End Sub
+    Public Overloads Property Value() As Object
+        Get
+            If _isNull Then
+                Return System.DBNull.Value
+            End If
+            Return MyBase.Value
+        End Get
+        Set(ByVal value As Object)
+            SetDBValue(value)
+        End Set
+    End Property
+    Private Sub my_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ValueChanged
+        SetDBValue(CType(sender, NumericUpDown).Value)
+    End Sub
+End Class
