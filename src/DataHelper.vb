@@ -253,7 +253,7 @@ Public Class DataHelper
 
     End Function
 
-    Public Function ExecuteNonQuery(ByVal sql As String, ByVal params() As OleDbParameter) As Integer
+    Public Function ExecuteNonQuery(ByVal sql As String, ByVal ParamArray params() As OleDbParameter) As Integer
         Dim res As Integer
 
         Using connection As New OleDbConnection(_connectionString)
@@ -309,7 +309,7 @@ Public Class DataHelper
         Return res
     End Function
 
-    Public Function ExecuteInsertQuery(ByVal sql As String, ByVal params() As OleDbParameter) As Integer
+    Public Function ExecuteInsertQuery(ByVal sql As String, ByVal ParamArray params() As OleDbParameter) As Integer
         Dim res As Integer = 0
 
         Using cmd As New OleDbCommand()

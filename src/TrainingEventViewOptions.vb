@@ -1,7 +1,7 @@
 Public Class TrainingEventViewOptions
 
     Protected Overrides Function GetViewData() As ViewDataBase
-        Return TrainingEvent
+        Return MyGlobals.TrainingEvent
     End Function
 
     Friend Overrides Sub InitializeQueryMaintenanceControl()
@@ -9,7 +9,7 @@ Public Class TrainingEventViewOptions
     End Sub
 
     Protected Overrides Sub LoadOptions()
-        LoadCombo(comboTraining, Training)
+        LoadCombo(comboTraining, MyGlobals.Training)
         LoadQueryCombo(comboQueries, GetViewData)
     End Sub
 

@@ -11,15 +11,15 @@ Public Class frmAddTrainingEmployees
     Friend Sub LoadDialog(ByVal trainingID As Integer)
         _trainingID = trainingID
 
-        _trainingExpirationDays = Training.GetTrainingExpirationDays(_trainingID)
-        _trainingName = Training.GetTrainingName(_trainingID)
+        _trainingExpirationDays = MyGlobals.Training.GetTrainingExpirationDays(_trainingID)
+        _trainingName = MyGlobals.Training.GetTrainingName(_trainingID)
         If Not String.IsNullOrEmpty(_trainingName) Then
             DialogBoxHeadingControl1.HeadingText = _trainingName
         End If
 
         Dim ds As DataSet = Nothing
         Try
-            ds = Training.GetEmployeesWithoutTraining(_trainingID)
+            ds = MyGlobals.Training.GetEmployeesWithoutTraining(_trainingID)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -105,7 +105,7 @@ Public Class frmAddTrainingEmployees
 
                 ' An exception stops the loop, so employees after the failing one are not saved,
                 ' while earlier ones stay saved.
-                Employee.AddTraining(employeeId, _trainingID, dateQualified, dateExpires, trainingNotes)
+                MyGlobals.Employee.AddTraining(employeeId, _trainingID, dateQualified, dateExpires, trainingNotes)
 
             Next
         Catch ex As Exception

@@ -54,7 +54,7 @@ Public Class frmAddTrainingEventEmployees
             ' a filter change.
             _bs = New BindingSource(ds, ds.Tables(0).TableName)
             DataGridViewEmployees.DataSource = _bs
-            SetupGridView(DataGridViewEmployees, TrainingEvent.GetAllFields)
+            SetupGridView(DataGridViewEmployees, MyGlobals.TrainingEvent.GetAllFields)
         End If
     End Sub
 
@@ -128,7 +128,7 @@ Public Class frmAddTrainingEventEmployees
         If Not IsNothing(_selectedEmployees) Then
             UpdateSelectedEmployees()
 
-            TrainingEvent.UpdateEmployees(_TrainingEventID, _selectedEmployees)
+            MyGlobals.TrainingEvent.UpdateEmployees(_TrainingEventID, _selectedEmployees)
         End If
 
         Me.Close()
