@@ -29,10 +29,10 @@ Partial Class DialogBoxHeadingControl
         'lblSubHeading
         '
         Me.lblSubHeading.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lblSubHeading.Location = New System.Drawing.Point(8, 26)
+        Me.lblSubHeading.Location = New System.Drawing.Point(8, 22)
         Me.lblSubHeading.Name = "lblSubHeading"
-        Me.lblSubHeading.Padding = New System.Windows.Forms.Padding(12, 2, 0, 0)
-        Me.lblSubHeading.Size = New System.Drawing.Size(384, 30)
+        Me.lblSubHeading.Padding = New System.Windows.Forms.Padding(12, 0, 0, 0)
+        Me.lblSubHeading.Size = New System.Drawing.Size(384, 38)
         Me.lblSubHeading.TabIndex = 1
         Me.lblSubHeading.UseMnemonic = False
         '
@@ -41,9 +41,9 @@ Partial Class DialogBoxHeadingControl
         Me.lblHeading.AutoEllipsis = True
         Me.lblHeading.Dock = System.Windows.Forms.DockStyle.Top
         Me.lblHeading.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblHeading.Location = New System.Drawing.Point(8, 6)
+        Me.lblHeading.Location = New System.Drawing.Point(8, 4)
         Me.lblHeading.Name = "lblHeading"
-        Me.lblHeading.Size = New System.Drawing.Size(384, 20)
+        Me.lblHeading.Size = New System.Drawing.Size(384, 18)
         Me.lblHeading.TabIndex = 0
         Me.lblHeading.UseMnemonic = False
         '
@@ -55,7 +55,7 @@ Partial Class DialogBoxHeadingControl
         Me.Controls.Add(Me.lblSubHeading)
         Me.Controls.Add(Me.lblHeading)
         Me.Name = "DialogBoxHeadingControl"
-        Me.Padding = New System.Windows.Forms.Padding(8, 6, 8, 4)
+        Me.Padding = New System.Windows.Forms.Padding(8, 4, 8, 0)
         Me.Size = New System.Drawing.Size(400, 60)
         Me.ResumeLayout(False)
 

@@ -27,7 +27,6 @@ Partial Class InfoPanelSelector
         'btnHome
         '
         Me.btnHome.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.btnHome.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnHome.Name = "btnHome"
         Me.btnHome.Padding = New System.Windows.Forms.Padding(6, 0, 6, 0)
         Me.btnHome.Size = New System.Drawing.Size(52, 22)
