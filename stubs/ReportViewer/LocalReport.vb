@@ -158,6 +158,7 @@ Namespace Microsoft.Reporting.WinForms
                 For k As Integer = 0 To items.Count - 1
                     WriteSubreport(lines, items(k), subreports(k), table.Rows(i), fields, indent & "    ")
                 Next
+                If items.Count > 0 Then lines.Add("")
             Next
         End Sub
 
