@@ -182,6 +182,7 @@ Namespace Global.System.Data.OleDb
                         row(names(i)) = If(Convert.IsDBNull(values(i)) OrElse values(i).GetType Is t, values(i), Convert.ChangeType(values(i), t, Globalization.CultureInfo.InvariantCulture))
                     Next
                     table.Rows.Add(row)
+                    row.AcceptChanges()
                 Next
                 Return rows.Count
             Catch ex As SqliteException
