@@ -176,13 +176,11 @@ Namespace Global.System.Data.OleDb
                     table.Columns.Add(names(i), t)
                 Next
                 For Each values As Object() In rows
-                    Dim row As DataRow = table.NewRow
                     For i As Integer = 0 To values.Length - 1
-                        Dim t As Type = table.Columns(names(i)).DataType
-                        row(names(i)) = If(Convert.IsDBNull(values(i)) OrElse values(i).GetType Is t, values(i), Convert.ChangeType(values(i), t, Globalization.CultureInfo.InvariantCulture))
+                        Dim t As Type = table.Columns(i).DataType
+                        If Not Convert.IsDBNull(values(i)) AndAlso values(i).GetType IsNot t Then values(i) = Convert.ChangeType(values(i), t, Globalization.CultureInfo.InvariantCulture)
                     Next
-                    table.Rows.Add(row)
-                    row.AcceptChanges()
+                    table.LoadDataRow(values, True)
                 Next
                 Return rows.Count
             Catch ex As SqliteException
