@@ -37,6 +37,7 @@ Public Class frmMain
             LicenseCheckCompleted = True
             If Not HaveValidLicense() Then
                 Me.Close()
+                Return
             End If
             ' An empty saved path, which Closing writes when no database is open, leads to the
             ' no-database dialog.
@@ -499,8 +500,10 @@ Public Class frmMain
                 Me.ResumeLayout()
                 SetStatus(Nothing)
 
-                ' Open the last view
-                SetView(ViewIndex)
+                ' Open the last view: on the first load, the one saved on close
+                Static loaded As Boolean
+                SetView(If(loaded, ViewIndex, CType(My.Settings.DefaultViewIndex, ViewTypes)))
+                loaded = True
                 result = True
             Catch ex As Exception
                 SetStatus(Nothing)
