@@ -71,6 +71,8 @@ Public Class DetailsInfoPanelBase
             Dim drvParentNewRecord As DataRowView
 
             drvParentNewRecord = CType(ParentBindingSource.AddNew(), DataRowView)
+            ' Mono's AddNew leaves the position on the old row; the new row is made current here.
+            ParentBindingSource.Position = ParentBindingSource.IndexOf(drvParentNewRecord)
 
             Dim dr As DataRow = drvParentNewRecord.Row
 
