@@ -110,10 +110,11 @@ Public Class ListInfoPanelBase
         GridView.AutoGenerateColumns = True
 
         Dim ds As DataSet = GetDataSource()
+        ' Mono's grid makes its columns only when its DataSource is set and fails on a list reset
+        ' while bound, so it is unbound while the data changes.
         Dim bs As BindingSource = DataBindingSource
-        bs.DataSource = ds
-        ' Mono's grid makes its rows and columns only when its DataSource is set, so it is bound again.
         GridView.DataSource = Nothing
+        bs.DataSource = ds
         GridView.DataSource = bs
 
         Dim fldList As Dictionary(Of String, FieldInfo)

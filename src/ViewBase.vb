@@ -404,13 +404,13 @@ Public Class ViewBase
                     hts.HeadingText = ViewOptions.ViewTitle
                 End If
 
+                ' Mono's grid makes its columns only when its DataSource is set and fails on a
+                ' list reset while bound, so it is unbound while the data changes.
+                ViewGridView.DataSource = Nothing
                 ViewBindingSource.DataSource = ds
                 ' Only the first table is bound. A dataset with no tables leaves DataMember
                 ' unchanged.
                 If ds.Tables.Count > 0 Then ViewBindingSource.DataMember = (ds.Tables(0).TableName)
-                ' Mono's grid makes its columns only when its DataSource is set, not when the
-                ' binding source gets its first list, so it is bound again.
-                ViewGridView.DataSource = Nothing
                 ViewGridView.DataSource = ViewBindingSource
 
                 'Align fieldlabels with columnheaders
