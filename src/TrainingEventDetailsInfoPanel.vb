@@ -23,6 +23,8 @@ Public Class TrainingEventDetailsInfoPanel
 
                     Try
                         Dim newRowView As DataRowView = CType(Me.ParentBindingSource.AddNew(), DataRowView)
+                        ' Mono's AddNew leaves the position on the old row; the new row is made current here.
+                        Me.ParentBindingSource.Position = Me.ParentBindingSource.IndexOf(newRowView)
                         Dim newRow As DataRow = newRowView.Row
 
                         ' SetAdded is only valid on an Unchanged row; marking it Added makes the
