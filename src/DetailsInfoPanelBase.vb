@@ -44,6 +44,12 @@ Public Class DetailsInfoPanelBase
         Debug.Print("DetailsInfoPanel[{0}].SavePendingChanges()", Me.Name)
         Try
             If HaveCurrentRecord Then
+                ' Mono's EndEdit does not pull the focused control's value, so it is written here.
+                If Not IsNothing(ActiveControl) Then
+                    For Each b As Binding In ActiveControl.DataBindings
+                        b.WriteValue()
+                    Next
+                End If
                 ' EndEdit first commits the current row's edit into the DataSet, so HasChanges can
                 ' see it.
                 Me.ParentBindingSource.EndEdit()
