@@ -38,7 +38,7 @@ Partial Class frmVersionLog
         Me.txtLog.ReadOnly = True
         Me.txtLog.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtLog.Size = New System.Drawing.Size(376, 200)
-        Me.txtLog.TabIndex = 0
+        Me.txtLog.TabIndex = 1
         '
         'btnClose
         '
@@ -47,7 +47,7 @@ Partial Class frmVersionLog
         Me.btnClose.Location = New System.Drawing.Point(308, 222)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(80, 25)
-        Me.btnClose.TabIndex = 1
+        Me.btnClose.TabIndex = 0
         Me.btnClose.Text = "Close"
         Me.btnClose.UseVisualStyleBackColor = True
         '
