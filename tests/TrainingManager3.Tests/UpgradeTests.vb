@@ -29,7 +29,7 @@ Public Class UpgradeTests
         If placed Then IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "new_TrainingManagerMDB"), template)
         ' The dialog's message boxes are closed as they appear.
         Dim closer As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
-        AddHandler closer.Tick, Sub() Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(f) TypeOf f IsNot frmUpgrade).ToList.ForEach(Sub(f) f.Close())
+        AddHandler closer.Tick, Sub() Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(f) TypeOf f IsNot frmUpgrade AndAlso Not f.InvokeRequired).ToList.ForEach(Sub(f) f.Close())
         Try
             Using frm As New frmUpgrade
                 frm.txtOriginalDatabase.Text = oldFile
