@@ -185,7 +185,7 @@ Public Class HelpManager
             If Not System.IO.File.Exists(helpFilePath) Then
                 Throw New Exception("The Help File cannot be found")
             End If
-            Diagnostics.Process.Start(helpFilePath)
+            Process.Start(helpFilePath)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
         End Try

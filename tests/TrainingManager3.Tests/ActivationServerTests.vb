@@ -17,7 +17,7 @@ Public Class ActivationServerTests
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         Dim saved As IWebProxy = WebRequest.DefaultWebProxy
-        Using server As Process = Process.Start(info)
+        Using server As System.Diagnostics.Process = System.Diagnostics.Process.Start(info)
             Try
                 server.StandardOutput.ReadLine()
                 WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", port)
