@@ -1,5 +1,5 @@
-' Explorer.exe: stand-in for Windows' file manager, which frmAbout runs with the database folder. Under Mono the
-' program finds it in its working folder or on PATH; it hands the folder to the desktop's opener (xdg-open).
+' Explorer.exe: stand-in for Windows' file manager, which the About box's database folder link runs with the
+' folder. Placed next to the program, it hands the folder to the desktop's opener, xdg-open.
 Module Explorer
     ''' <summary>
     ''' Opens the folder given as the first argument with xdg-open.
