@@ -408,6 +408,8 @@ Public Class ViewBase
                 ' Only the first table is bound. A dataset with no tables leaves DataMember
                 ' unchanged.
                 If ds.Tables.Count > 0 Then ViewBindingSource.DataMember = (ds.Tables(0).TableName)
+                ' Mono's grid makes its columns only when its DataSource is set, so it is set again.
+                ViewGridView.DataSource = Nothing : ViewGridView.DataSource = ViewBindingSource
 
                 'Align fieldlabels with columnheaders
                 Dim fields As Dictionary(Of String, FieldInfo) = _
@@ -469,8 +471,8 @@ Public Class ViewBase
 
             Else
 
-                'Collapse the column
-                ViewGridView.Columns(index).Width = 0
+                'Collapse the column (Windows turns a width under MinimumWidth into MinimumWidth; Mono throws)
+                ViewGridView.Columns(index).Width = ViewGridView.Columns(index).MinimumWidth
 
             End If
         Next
