@@ -143,18 +143,21 @@ Public Class CustomQuery
 
         Select Case operatorType
             ' Dates go between # delimiters. Only letters, digits, space and / - . : , are
-            ' accepted; anything else drops the item.
+            ' accepted; anything else drops the item. The value is in the user's culture
+            ' (QueryItemControl.Value) and Jet reads #a/b/c# as month/day/year, so it is rewritten.
             Case OperatorTypes.DateEquals, OperatorTypes.DateGreater, OperatorTypes.DateLess
-                If Not IsDateLiteralText(value) Then
+                Dim day As Date
+                If Not IsDateLiteralText(value) OrElse Not Date.TryParse(value, day) Then
                     Return String.Empty
                 End If
-            ' Numbers are parsed and rewritten in invariant culture so the SQL always uses a dot
-            ' separator. For example "1,000.5" becomes 1000.5, and text that is not a number drops
-            ' the item.
+                value = day.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+            ' Numbers are parsed in the user's culture and rewritten in invariant culture so the SQL
+            ' always uses a dot separator. For example "1,000.5" becomes 1000.5, and text that is
+            ' not a number drops the item.
             Case OperatorTypes.NumEquals, OperatorTypes.NumGreater, OperatorTypes.NumGreaterEquals, OperatorTypes.NumLess, OperatorTypes.NumLessEquals
                 Dim number As Decimal
                 If Not Decimal.TryParse(value.Trim(), System.Globalization.NumberStyles.Number Or System.Globalization.NumberStyles.AllowExponent, _
-                    System.Globalization.CultureInfo.InvariantCulture, number) Then
+                    System.Globalization.CultureInfo.CurrentCulture, number) Then
                     Return String.Empty
                 End If
                 value = number.ToString(System.Globalization.CultureInfo.InvariantCulture)
