@@ -2,12 +2,13 @@ Imports System.Windows.Forms
 
 ''' <summary>
 ''' The program's own controls as the main window joins them: the Training view with its panel
-''' selector, header strip, options and attachments panel, on a database made from the template.
+''' selector, header strip, options, attachments panel and keyword combo, on a database made from
+''' the template.
 ''' </summary>
 Public Class ControlsTests
 
 #Region "Helpers"
-    ''' <summary>Training T1 (in role R1, with a custom keyword field Level = "Basic") and T2.</summary>
+    ''' <summary>Training T1 (in role R1, custom keyword field Level = "Basic") and T2.</summary>
     Private Shared Function NewDatabase(ByRef t1 As Integer) As String
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".tm3")
         IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "new_TrainingManagerMDB"), path)
@@ -40,22 +41,33 @@ Public Class ControlsTests
             main.OpenDatabase(path)
         Else
             Training_Manager_3.My.Settings.DatabasePath = path
-            AddHandler Application.Idle, AddressOf ContinueTrial
-            main.Show()
-            RemoveHandler Application.Idle, AddressOf ContinueTrial
+            Answering(Of frmActivationRequired)(Sub(f) f.DialogResult = DialogResult.Cancel, AddressOf main.Show)
         End If
         main.SetView(ViewDataBase.ViewTypes.Training)
         Return main
     End Function
 
-    Private Shared Sub ContinueTrial(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms
-            If TypeOf f Is frmActivationRequired Then f.DialogResult = DialogResult.Cancel
-        Next
+    ''' <summary>Runs open and answers each dialog of type T that it shows.</summary>
+    Private Shared Sub Answering(Of T As Form)(ByVal answer As Action(Of T), ByVal open As Action)
+        Dim handler As EventHandler = Sub(sender, e)
+                                          For Each f As T In Application.OpenForms.OfType(Of T).Where(Function(x) x.Visible).ToList
+                                              answer(f)
+                                          Next
+                                      End Sub
+        AddHandler Application.Idle, handler
+        Try
+            open()
+        Finally
+            RemoveHandler Application.Idle, handler
+        End Try
     End Sub
 
     Private Shared Function Listed(ByVal bs As BindingSource, ByVal column As String) As String
         Return String.Join(",", bs.List.Cast(Of DataRowView).Select(Function(r) r(column).ToString))
+    End Function
+
+    Private Shared Function KeywordCombo(ByVal v As TrainingView) As hgComboBox
+        Return v.TrainingDetailsInfoPanel1.TableLayoutPanel1.Controls.OfType(Of hgComboBox).Single
     End Function
 #End Region
 
@@ -78,13 +90,12 @@ Public Class ControlsTests
     Public Sub TrainingOptions_ForRole_ListsThatRolesTrainingUnderItsTitle()
         Dim t1 As Integer
         Dim main As frmMain = MainWindow(NewDatabase(t1))
-        Dim options As TrainingViewOptions = main.NavBar1.ViewOptionsTraining1
         Assert.Equal("T1,T2", Listed(main.TrainingView1.ViewBindingSource, "TrainingName"))
 
-        options.optionForRole.Checked = True
+        main.NavBar1.ViewOptionsTraining1.optionForRole.Checked = True
         Assert.Equal("Training for role: R1", main.TrainingView1.HeaderToolStrip1.HeadingText)
         Assert.Equal("T1", Listed(main.TrainingView1.ViewBindingSource, "TrainingName"))
-        options.optionAll.Checked = True
+        main.NavBar1.ViewOptionsTraining1.optionAll.Checked = True
     End Sub
 
     <Fact>
@@ -104,10 +115,26 @@ Public Class ControlsTests
     <Fact>
     Public Sub KeywordCombo_ListsTheFieldsKeywordsAndShowsTheRecordsValue()
         Dim t1 As Integer
-        Dim v As TrainingView = MainWindow(NewDatabase(t1)).TrainingView1
-        Dim combo As hgComboBox = v.TrainingDetailsInfoPanel1.TableLayoutPanel1.Controls.OfType(Of hgComboBox).Single
+        Dim combo As hgComboBox = KeywordCombo(MainWindow(NewDatabase(t1)).TrainingView1)
         Assert.Equal({"Basic", "Advanced"}, combo.ComboBox1.Items.Cast(Of String))
         Assert.Equal("Basic", combo.ComboBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub KeywordCombo_EditListButton_AddsAKeywordToTheField()
+        Dim t1 As Integer
+        Dim v As TrainingView = MainWindow(NewDatabase(t1)).TrainingView1
+        Dim combo As hgComboBox = KeywordCombo(v)
+        Answering(Of frmKeywordMaintenance)(Sub(f)
+                                                f.txtNewKeyword.Text = "Expert"
+                                                f.btnAdd.PerformClick()
+                                                f.Close()
+                                            End Sub, AddressOf combo.btnEditList.PerformClick)
+
+        Assert.Equal({"Basic", "Advanced", "Expert"}, combo.ComboBox1.Items.Cast(Of String))
+        Assert.Equal("Basic", combo.ComboBox1.Text)
+        Dim level As FieldInfo = v.GetViewDataBase.GetAllFields.Values.Single(Function(fi) fi.FieldLabel = "Level")
+        Assert.Equal(3, v.GetViewDataBase.Keywords.GetKeywords(level.FieldID).Rows.Count)
     End Sub
 
 End Class
