@@ -1,11 +1,15 @@
 Imports System.Windows.Forms
 
+' Mono's WinForms is not safe on parallel threads, and the start path reads the shared trial settings.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The program's own controls as the main window joins them: the Training view with its panel
 ''' selector, header strip, options, attachments panel and keyword combo, on a database made from
 ''' the template.
 ''' </summary>
 Public Class ControlsTests
+    Implements IDisposable
 
 #Region "Helpers"
     ''' <summary>Training T1 (in role R1, custom keyword field Level = "Basic") and T2.</summary>
@@ -31,21 +35,26 @@ Public Class ControlsTests
         Return path
     End Function
 
+    Private ReadOnly _firstDate As Date = Training_Manager_3.My.Settings.FirstDate
+    Private _t1 As Integer
+    Private ReadOnly _main As frmMain
+
     ''' <summary>
-    ''' The main window on this thread with the database open and the Training view chosen. The first
-    ''' time it starts as the program does: the saved database is reopened and the trial continued.
+    ''' Each test starts the main window as the program does, on a trial that is still running: the
+    ''' saved database is reopened and the trial continued. It shows the Training view.
     ''' </summary>
-    Private Shared Function MainWindow(ByVal path As String) As frmMain
-        Dim main As frmMain = Training_Manager_3.My.MyProject.Forms.frmMain
-        If main.Visible Then
-            main.OpenDatabase(path)
-        Else
-            Training_Manager_3.My.Settings.DatabasePath = path
-            Answering(Of frmActivationRequired)(Sub(f) f.DialogResult = DialogResult.Cancel, AddressOf main.Show)
-        End If
-        main.SetView(ViewDataBase.ViewTypes.Training)
-        Return main
-    End Function
+    Public Sub New()
+        Training_Manager_3.My.Settings.FirstDate = Now.Date
+        Training_Manager_3.My.Settings.DatabasePath = NewDatabase(_t1)
+        _main = Training_Manager_3.My.MyProject.Forms.frmMain
+        Answering(Of frmActivationRequired)(Sub(f) f.DialogResult = DialogResult.Cancel, AddressOf _main.Show)
+        _main.SetView(ViewDataBase.ViewTypes.Training)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _main.Close()
+        Training_Manager_3.My.Settings.FirstDate = _firstDate
+    End Sub
 
     ''' <summary>Runs open and answers each dialog of type T that it shows.</summary>
     Private Shared Sub Answering(Of T As Form)(ByVal answer As Action(Of T), ByVal open As Action)
@@ -73,8 +82,7 @@ Public Class ControlsTests
 
     <Fact>
     Public Sub SelectorHome_ShowsTheDetailsPanel()
-        Dim t1 As Integer
-        Dim v As TrainingView = MainWindow(NewDatabase(t1)).TrainingView1
+        Dim v As TrainingView = _main.TrainingView1
 
         v.navBtnRoles.PerformClick()
         Assert.Equal(0, v.panelDetails.Controls.GetChildIndex(v.TrainingRolesInfoPanel1))
@@ -88,42 +96,36 @@ Public Class ControlsTests
 
     <Fact>
     Public Sub TrainingOptions_ForRole_ListsThatRolesTrainingUnderItsTitle()
-        Dim t1 As Integer
-        Dim main As frmMain = MainWindow(NewDatabase(t1))
-        Assert.Equal("T1,T2", Listed(main.TrainingView1.ViewBindingSource, "TrainingName"))
+        Dim v As TrainingView = _main.TrainingView1
+        Assert.Equal("T1,T2", Listed(v.ViewBindingSource, "TrainingName"))
 
-        main.NavBar1.ViewOptionsTraining1.optionForRole.Checked = True
-        Assert.Equal("Training for role: R1", main.TrainingView1.HeaderToolStrip1.HeadingText)
-        Assert.Equal("T1", Listed(main.TrainingView1.ViewBindingSource, "TrainingName"))
-        main.NavBar1.ViewOptionsTraining1.optionAll.Checked = True
+        _main.NavBar1.ViewOptionsTraining1.optionForRole.Checked = True
+        Assert.Equal("Training for role: R1", v.HeaderToolStrip1.HeadingText)
+        Assert.Equal("T1", Listed(v.ViewBindingSource, "TrainingName"))
     End Sub
 
     <Fact>
     Public Sub AttachmentsPanel_ListsTheRecordsAttachments()
-        Dim t1 As Integer
-        Dim v As TrainingView = MainWindow(NewDatabase(t1)).TrainingView1
+        Dim v As TrainingView = _main.TrainingView1
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".txt")
         IO.File.WriteAllText(file, "certificate")
-        v.GetViewDataBase.Attachments.AddAttachment(t1, ViewDataBase.ViewTypes.Training, file)
+        v.GetViewDataBase.Attachments.AddAttachment(_t1, ViewDataBase.ViewTypes.Training, file)
 
         v.navBtnAttachments.PerformClick()
         Assert.Equal("Attachments for T1", v.AttachmentsInfoPanel1.InfoPanelHeadingControl1.HeadingText)
         Assert.Equal(IO.Path.GetFileName(file), Listed(v.AttachmentsInfoPanel1.bsAttachments, "FileName"))
-        v.InfoPanelSelector1.Items(0).PerformClick()
     End Sub
 
     <Fact>
     Public Sub KeywordCombo_ListsTheFieldsKeywordsAndShowsTheRecordsValue()
-        Dim t1 As Integer
-        Dim combo As hgComboBox = KeywordCombo(MainWindow(NewDatabase(t1)).TrainingView1)
+        Dim combo As hgComboBox = KeywordCombo(_main.TrainingView1)
         Assert.Equal({"Basic", "Advanced"}, combo.ComboBox1.Items.Cast(Of String))
         Assert.Equal("Basic", combo.ComboBox1.Text)
     End Sub
 
     <Fact>
     Public Sub KeywordCombo_EditListButton_AddsAKeywordToTheField()
-        Dim t1 As Integer
-        Dim v As TrainingView = MainWindow(NewDatabase(t1)).TrainingView1
+        Dim v As TrainingView = _main.TrainingView1
         Dim combo As hgComboBox = KeywordCombo(v)
         Answering(Of frmKeywordMaintenance)(Sub(f)
                                                 f.txtNewKeyword.Text = "Expert"
