@@ -37,6 +37,7 @@ Public Class ControlsTests
 
     Private ReadOnly _firstDate As Date = Training_Manager_3.My.Settings.FirstDate
     Private _t1 As Integer
+    Private ReadOnly _path As String = NewDatabase(_t1)
     Private ReadOnly _main As frmMain
 
     ''' <summary>
@@ -45,7 +46,7 @@ Public Class ControlsTests
     ''' </summary>
     Public Sub New()
         Training_Manager_3.My.Settings.FirstDate = Now.Date
-        Training_Manager_3.My.Settings.DatabasePath = NewDatabase(_t1)
+        Training_Manager_3.My.Settings.DatabasePath = _path
         _main = Training_Manager_3.My.MyProject.Forms.frmMain
         Answering(Of frmActivationRequired)(Sub(f) f.DialogResult = DialogResult.Cancel, AddressOf _main.Show)
         _main.SetView(ViewDataBase.ViewTypes.Training)
@@ -54,6 +55,7 @@ Public Class ControlsTests
     Public Sub Dispose() Implements IDisposable.Dispose
         _main.Close()
         Training_Manager_3.My.Settings.FirstDate = _firstDate
+        IO.File.Delete(_path)
     End Sub
 
     ''' <summary>Runs open and answers each dialog of type T that it shows.</summary>
