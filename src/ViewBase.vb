@@ -473,7 +473,7 @@ Public Class ViewBase
 
             Else
 
-                'Collapse the column (Mono refuses a width below MinimumWidth)
+                'Collapse the column (Windows turns a width under MinimumWidth into MinimumWidth; Mono throws)
                 ViewGridView.Columns(index).Width = ViewGridView.Columns(index).MinimumWidth
 
             End If
