@@ -17,10 +17,13 @@ Public Class DBNumberPicker
             MyBase.Value = 0
         ElseIf IsNumeric(val) Then
             _isNull = False
-            ' Non-numeric input leaves the state unchanged. Unlike the date picker, bindings are
-            ' not written here.
+            ' Non-numeric input leaves the state unchanged.
             MyBase.Value = CType(val, Decimal)
         End If
+        ' As in the date picker, the value goes straight into the bound row.
+        For Each bnd As Binding In Me.DataBindings
+            bnd.WriteValue()
+        Next
         _flagging = False
     End Sub
     Public Overloads Property Value() As Object
