@@ -16,10 +16,11 @@ CREATE TABLE tblQueryItems (QueryItemID INTEGER PRIMARY KEY AUTOINCREMENT, Query
 CREATE TABLE tblFields (FieldID INTEGER PRIMARY KEY AUTOINCREMENT, ViewID LONG NOT NULL DEFAULT 0, ColumnName TEXT(64) NOT NULL COLLATE NOCASE, DisplayIndex LONG NOT NULL DEFAULT 0, FieldLabel TEXT(255), FieldType LONG NOT NULL DEFAULT 0);
 CREATE TABLE tblFieldOptionValues (FieldID LONG, OptionValue TEXT(255) COLLATE NOCASE);
 CREATE TABLE tblSettings (SettingsID LONG PRIMARY KEY, AttachmentsPath TEXT(255), ReportsPath TEXT(255));
--- Order and editors of the built-in fields in the details panels (FieldType 4 = memo).
+-- Order and editors of the built-in fields in the details panels (FieldType 4 = memo). DisplayIndex counts
+-- from 0, as the list positions that frmCustomization's Move Up/Down writes.
 INSERT INTO tblFields (ViewID, ColumnName, DisplayIndex, FieldLabel, FieldType) VALUES
- (0, 'EmployeeName', 1, 'Employee Name', 0), (0, 'EmployeeEmail', 2, 'Email', 0), (0, 'EmployeeNotes', 3, 'Notes', 4),
- (1, 'TrainingName', 1, 'Training Name', 0), (1, 'ExpiresInDays', 2, 'Expires in days', 3), (1, 'TrainingNotes', 3, 'Notes', 4),
- (2, 'RoleName', 1, 'Role Name', 0), (2, 'RoleComments', 2, 'Comments', 0),
- (3, 'TrainingEventName', 1, 'Name', 0), (3, 'TrainingEventDate', 2, 'TrainingEvent Date', 1), (3, 'TrainingEventLocation', 3, 'Location', 0),
- (3, 'TrainingEventNotes', 4, 'Description', 0), (3, 'TrainingEventActualDate', 5, 'Actual Date', 1);
+ (0, 'EmployeeName', 0, 'Employee Name', 0), (0, 'EmployeeEmail', 1, 'Email', 0), (0, 'EmployeeNotes', 2, 'Notes', 4),
+ (1, 'TrainingName', 0, 'Training Name', 0), (1, 'ExpiresInDays', 1, 'Expires in days', 3), (1, 'TrainingNotes', 2, 'Notes', 4),
+ (2, 'RoleName', 0, 'Role Name', 0), (2, 'RoleComments', 1, 'Comments', 0),
+ (3, 'TrainingEventName', 0, 'Name', 0), (3, 'TrainingEventDate', 1, 'TrainingEvent Date', 1), (3, 'TrainingEventLocation', 2, 'Location', 0),
+ (3, 'TrainingEventNotes', 3, 'Description', 0), (3, 'TrainingEventActualDate', 4, 'Actual Date', 1);
