@@ -56,6 +56,11 @@ Namespace Global.System.Data.OleDb
                     Case "TEXT" : result = m.Groups(1).Value & "TEXT" & m.Groups(3).Value & " COLLATE NOCASE"
                 End Select
             End If
+            ' Jet takes column names SQLite reserves (a custom field named Limit): the column names of
+            ' the INSERT and UPDATE statements DataHelper builds are bracketed.
+            m = Regex.Match(result, "^(\s*INSERT\s+INTO\s+\w+\s*\()([^)]*)(\)\s*VALUES.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+            If m.Success Then result = m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "\w+", "[$0]") & m.Groups(3).Value
+            If Regex.IsMatch(result, "^\s*UPDATE\s", RegexOptions.IgnoreCase) Then result = Regex.Replace(result, "(\w+)=\?", "[$1]=?")
             Return result
         End Function
 
