@@ -7,7 +7,7 @@ Public Class DatabaseTests
 #Region "Helpers"
     Private Shared ReadOnly Today As Date = Date.Today
 
-    Private Shared Function NewDatabase() As ConnectionInfo
+    Friend Shared Function NewDatabase() As ConnectionInfo
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".tm3")
         ' CreateDB copies from the program's folder; in a test run that is the test host's, so the
         ' template the build put beside the tests is copied instead.
@@ -16,7 +16,7 @@ Public Class DatabaseTests
     End Function
 
     ''' <summary>Adds a record the way the details panel saves a new row.</summary>
-    Private Shared Function Add(ByVal view As ViewDataBase, ByVal ParamArray values() As Object) As Integer
+    Friend Shared Function Add(ByVal view As ViewDataBase, ByVal ParamArray values() As Object) As Integer
         Dim row As DataRow = view.GetRecord(0).Tables(0).NewRow
         For i As Integer = 0 To values.Length - 1 Step 2
             row(CStr(values(i))) = values(i + 1)
@@ -24,7 +24,7 @@ Public Class DatabaseTests
         Return view.Insert(row)
     End Function
 
-    Private Shared Function Names(ByVal ds As DataSet, ByVal column As String) As String
+    Friend Shared Function Names(ByVal ds As DataSet, ByVal column As String) As String
         Return String.Join(",", ds.Tables("Table").Rows.Cast(Of DataRow).Select(Function(r) r(column).ToString))
     End Function
 
