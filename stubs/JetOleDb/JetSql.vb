@@ -16,8 +16,9 @@ Namespace Global.System.Data.OleDb
         Private Const SqlNow As String = "strftime('%Y-%m-%d %H:%M:%S','now','localtime'"
 
         ''' <summary>
-        ''' Rewrites TOP, DELETE *, @@IDENTITY, Now(), Now()+n, #date#, "text" and the Jet types of
-        ''' ALTER TABLE ADD COLUMN; counts the ? placeholders outside literals.
+        ''' Rewrites TOP, DELETE *, @@IDENTITY, Now(), Now()+n, #date#, "text", the Jet types of
+        ''' ALTER TABLE ADD COLUMN and the column names of INSERT and UPDATE; counts the ?
+        ''' placeholders outside literals.
         ''' </summary>
         Friend Function Translate(ByVal sql As String, ByRef placeholders As Integer) As String
             Dim sb As New StringBuilder
@@ -56,8 +57,7 @@ Namespace Global.System.Data.OleDb
                     Case "TEXT" : result = m.Groups(1).Value & "TEXT" & m.Groups(3).Value & " COLLATE NOCASE"
                 End Select
             End If
-            ' Jet takes column names SQLite reserves (a custom field named Limit): the column names of
-            ' the INSERT and UPDATE statements DataHelper builds are bracketed.
+            ' Jet takes column names SQLite reserves (a custom field named Limit), so they are bracketed.
             m = Regex.Match(result, "^(\s*INSERT\s+INTO\s+\w+\s*\()([^)]*)(\)\s*VALUES.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             If m.Success Then result = m.Groups(1).Value & Regex.Replace(m.Groups(2).Value, "\w+", "[$0]") & m.Groups(3).Value
             If Regex.IsMatch(result, "^\s*UPDATE\s", RegexOptions.IgnoreCase) Then result = Regex.Replace(result, "(\w+)=\?", "[$1]=?")
