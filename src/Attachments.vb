@@ -35,7 +35,7 @@ Public Class Attachments
         If String.IsNullOrEmpty(settingsAttachmentsFolder) OrElse (Not System.IO.Directory.Exists(settingsAttachmentsFolder)) Then
             settingsAttachmentsFolder = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)
             'default path should be ~\\My Documents\TrainingManager\Attachments
-            settingsAttachmentsFolder = System.IO.Path.Combine(settingsAttachmentsFolder, "TrainingManager\Attachments")
+            settingsAttachmentsFolder = System.IO.Path.Combine(settingsAttachmentsFolder, "TrainingManager", "Attachments")
         End If
         Return settingsAttachmentsFolder
     End Function

@@ -50,7 +50,12 @@ Public Class AttachmentsInfoPanel
             Return
         End If
         Try
-            Process.Start(path)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono does not hand a document on to the desktop's opener, so the opener is run.
+                Process.Start("xdg-open", """" & path & """")
+            Else
+                Process.Start(path)
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
