@@ -7,7 +7,7 @@ Public Class DatabaseTests
 #Region "Helpers"
     Private Shared ReadOnly Today As Date = Date.Today
 
-    Private Shared Function NewDatabase() As ConnectionInfo
+    Friend Shared Function NewDatabase() As ConnectionInfo
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".tm3")
         ' CreateDB copies from the program's folder; in a test run that is the test host's, so the
         ' template the build put beside the tests is copied instead.
