@@ -50,12 +50,7 @@ Public Class AttachmentsInfoPanel
             Return
         End If
         Try
-            If Environment.OSVersion.Platform = PlatformID.Unix Then
-                ' Mono does not hand a document on to the desktop's opener, so the opener is run.
-                Process.Start("xdg-open", """" & path & """")
-            Else
-                Process.Start(path)
-            End If
+            Process.Start(path)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
