@@ -110,7 +110,11 @@ Public Class ListInfoPanelBase
         GridView.AutoGenerateColumns = True
 
         Dim ds As DataSet = GetDataSource()
-        DataBindingSource.DataSource = ds
+        Dim bs As BindingSource = DataBindingSource
+        bs.DataSource = ds
+        ' Mono's grid makes its rows and columns only when its DataSource is set, so it is bound again.
+        GridView.DataSource = Nothing
+        GridView.DataSource = bs
 
         Dim fldList As Dictionary(Of String, FieldInfo)
         fldList = GetViewData.GetAllFields()
