@@ -17,7 +17,8 @@ Public Class AddDialog
         ControlBox = False
         ShowInTaskbar = False
         Text = " "
-        Size = New Size(426, 365)
+        ' The size in the designers' 6x13 font units, scaled as their controls were for the current font.
+        Size = New Size(CInt(426 * CurrentAutoScaleDimensions.Width / 6), CInt(365 * CurrentAutoScaleDimensions.Height / 13))
 
         Dim c As Control
         ' Only top-level controls named exactly btnOK or btnCancel become the Enter and Escape
