@@ -268,6 +268,8 @@ Partial Class frmAddTrainingEventEmployees
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
+        ' Before ClientSize: Mono keeps the Size, not the ClientSize, when the caption appears.
+        Me.Text = " "
         Me.ClientSize = New System.Drawing.Size(532, 344)
         Me.ControlBox = False
         Me.Controls.Add(Me.TableLayoutPanel1)
@@ -275,7 +277,6 @@ Partial Class frmAddTrainingEventEmployees
         Me.Name = "frmAddTrainingEventEmployees"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = " "
         Me.TableLayoutPanel1.ResumeLayout(False)
         Me.PanelGroupBoxes.ResumeLayout(False)
         Me.groupBoxSelected.ResumeLayout(False)

@@ -155,6 +155,8 @@ Partial Class frmKeywordMaintenance
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.CancelButton = Me.btnCancel
+        ' Before ClientSize: Mono keeps the Size, not the ClientSize, when the caption appears.
+        Me.Text = " "
         Me.ClientSize = New System.Drawing.Size(383, 270)
         Me.ControlBox = False
         Me.Controls.Add(Me.lblNewKeyword)
@@ -174,7 +176,6 @@ Partial Class frmKeywordMaintenance
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = " "
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -172,6 +172,8 @@ Partial Class frmOptions
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.CancelButton = Me.btnCancel
+        ' Before ClientSize: Mono keeps the Size, not the ClientSize, when the caption appears.
+        Me.Text = " "
         Me.ClientSize = New System.Drawing.Size(434, 244)
         Me.ControlBox = False
         Me.Controls.Add(Me.DialogBoxHeadingControl1)
@@ -193,7 +195,6 @@ Partial Class frmOptions
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = " "
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -111,6 +111,8 @@ Partial Class frmQueryDetails
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.CancelButton = Me.btnCancel
+        ' Before ClientSize: Mono keeps the Size, not the ClientSize, when the caption appears.
+        Me.Text = " "
         Me.ClientSize = New System.Drawing.Size(506, 337)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnCancel)
@@ -125,7 +127,6 @@ Partial Class frmQueryDetails
         Me.Name = "frmQueryDetails"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = " "
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)

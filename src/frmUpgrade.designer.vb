@@ -188,6 +188,8 @@ Partial Class frmUpgrade
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.CancelButton = Me.btnCancel
+        ' Before ClientSize: Mono keeps the Size, not the ClientSize, when the caption appears.
+        Me.Text = " "
         Me.ClientSize = New System.Drawing.Size(469, 264)
         Me.ControlBox = False
         Me.Controls.Add(Me.lblSelectDB2)
@@ -207,7 +209,6 @@ Partial Class frmUpgrade
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = " "
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
