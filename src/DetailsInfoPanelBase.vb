@@ -44,8 +44,8 @@ Public Class DetailsInfoPanelBase
         Debug.Print("DetailsInfoPanel[{0}].SavePendingChanges()", Me.Name)
         Try
             If HaveCurrentRecord Then
-                ' Mono's EndEdit does not pull the focused control's value, so it is written here.
-                If Not IsNothing(ActiveControl) Then
+                ' Mono's EndEdit does not pull the focused control's value, so a typed one is written here.
+                If TypeOf ActiveControl Is TextBoxBase AndAlso CType(ActiveControl, TextBoxBase).Modified Then
                     For Each b As Binding In ActiveControl.DataBindings
                         b.WriteValue()
                     Next
