@@ -407,6 +407,9 @@ Public Class ViewBase
                 ' Mono's grid makes its columns only when its DataSource is set and fails on a
                 ' list reset while bound, so it is unbound while the data changes.
                 ViewGridView.DataSource = Nothing
+                ' Mono keeps a position past the end of a shorter new list and its bound details
+                ' then fail, so the position is brought within the new rows first.
+                If ds.Tables.Count > 0 AndAlso ViewBindingSource.Position >= ds.Tables(0).Rows.Count Then ViewBindingSource.Position = ds.Tables(0).Rows.Count - 1
                 ViewBindingSource.DataSource = ds
                 ' Only the first table is bound. A dataset with no tables leaves DataMember
                 ' unchanged.
