@@ -61,10 +61,9 @@ Public Class ViewOptionsBase
                 End With
             End If
             If TypeOf ctrl Is NumericUpDown Then
-                ' MouseUp and KeyUp are used here, so each spin click or key release raises a
-                ' change.
-                AddHandler DirectCast(ctrl, NumericUpDown).MouseUp, AddressOf HandleViewOptionChange
-                AddHandler DirectCast(ctrl, NumericUpDown).KeyUp, AddressOf HandleViewOptionChange
+                ' ValueChanged, so each spin click or entered number raises a change (Mono raises
+                ' no MouseUp for the spin buttons and no KeyUp on the NumericUpDown).
+                AddHandler DirectCast(ctrl, NumericUpDown).ValueChanged, AddressOf HandleViewOptionChange
             ElseIf TypeOf ctrl Is ComboBox Then
                 AddHandler DirectCast(ctrl, ComboBox).SelectedIndexChanged, AddressOf HandleViewOptionChange
             ElseIf TypeOf ctrl Is RadioButton Then
