@@ -405,8 +405,10 @@ Public Class ViewBase
                 End If
 
                 ' Mono's grid makes its columns only when its DataSource is set and fails on a
-                ' list reset while bound, so it is unbound while the data changes.
+                ' list reset while bound, so it is unbound while the data changes. Mono's reset
+                ' also reads the old position in the new list, so it starts from the first row.
                 ViewGridView.DataSource = Nothing
+                ViewBindingSource.Position = 0
                 ViewBindingSource.DataSource = ds
                 ' Only the first table is bound. A dataset with no tables leaves DataMember
                 ' unchanged.

@@ -100,10 +100,12 @@ Public Class ControlsTests
     Public Sub TrainingOptions_ForRole_ListsThatRolesTrainingUnderItsTitle()
         Dim v As TrainingView = _main.TrainingView1
         Assert.Equal("T1,T2", Listed(v.ViewBindingSource, "TrainingName"))
+        v.ViewBindingSource.Position = 1
 
         _main.NavBar1.ViewOptionsTraining1.optionForRole.Checked = True
         Assert.Equal("Training for role: R1", v.HeaderToolStrip1.HeadingText)
         Assert.Equal("T1", Listed(v.ViewBindingSource, "TrainingName"))
+        Assert.Same(v.ViewBindingSource, v.GetGridView.DataSource)
     End Sub
 
     <Fact>
