@@ -65,6 +65,8 @@ Public Class ViewOptionsBase
                 ' change.
                 AddHandler DirectCast(ctrl, NumericUpDown).MouseUp, AddressOf HandleViewOptionChange
                 AddHandler DirectCast(ctrl, NumericUpDown).KeyUp, AddressOf HandleViewOptionChange
+                ' Mono raises neither for its spin buttons and typing, only ValueChanged (Enter, leaving).
+                AddHandler DirectCast(ctrl, NumericUpDown).ValueChanged, AddressOf HandleViewOptionChange
             ElseIf TypeOf ctrl Is ComboBox Then
                 AddHandler DirectCast(ctrl, ComboBox).SelectedIndexChanged, AddressOf HandleViewOptionChange
             ElseIf TypeOf ctrl Is RadioButton Then

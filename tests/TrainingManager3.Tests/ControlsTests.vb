@@ -109,6 +109,14 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub TrainingOptions_ExpiringDays_ANewDayCountRelistsUnderItsTitle()
+        Dim opts As TrainingViewOptions = _main.NavBar1.ViewOptionsTraining1
+        opts.optionExpiringCertifications.Checked = True
+        opts.numExpiringDays.Value = 5
+        Assert.Equal("Training with certifications expiring within 5 days", _main.TrainingView1.HeaderToolStrip1.HeadingText)
+    End Sub
+
+    <Fact>
     Public Sub AttachmentsPanel_ListsTheRecordsAttachments()
         Dim v As TrainingView = _main.TrainingView1
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".txt")
