@@ -406,9 +406,9 @@ Public Class ViewBase
 
                 ' Mono's grid makes its columns only when its DataSource is set and fails on a
                 ' list reset while bound, so it is unbound while the data changes. Mono's reset
-                ' also reads the old position in the new list, so it starts from the first row.
+                ' also reads the old position in the new list, so it is kept within the new rows.
                 ViewGridView.DataSource = Nothing
-                ViewBindingSource.Position = 0
+                If ds.Tables.Count > 0 Then ViewBindingSource.Position = Math.Min(ViewBindingSource.Position, ds.Tables(0).Rows.Count - 1)
                 ViewBindingSource.DataSource = ds
                 ' Only the first table is bound. A dataset with no tables leaves DataMember
                 ' unchanged.
