@@ -14,25 +14,16 @@ Public Class ControlsTests
 #Region "Helpers"
     ''' <summary>Training T1 (in role R1, custom keyword field Level = "Basic") and T2.</summary>
     Private Shared Function NewDatabase(ByRef t1 As Integer) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".tm3")
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "new_TrainingManagerMDB"), path)
-        Dim ci As New ConnectionInfo(path)
+        Dim ci As ConnectionInfo = DatabaseTests.NewDatabase()
         Dim t As New Training(ci), r As New Role(ci)
         Dim level As String = t.AddCustomField("Level", Customization.FieldType.ComboBox)
-        Dim row As DataRow = t.GetRecord(0).Tables(0).NewRow
-        row("TrainingName") = "T1"
-        row(level) = "Basic"
-        t1 = t.Insert(row)
-        row = t.GetRecord(0).Tables(0).NewRow
-        row("TrainingName") = "T2"
-        t.Insert(row)
-        row = r.GetRecord(0).Tables(0).NewRow
-        row("RoleName") = "R1"
-        r.AddTrainingToRole(r.Insert(row), t1)
+        t1 = DatabaseTests.Add(t, "TrainingName", "T1", level, "Basic")
+        DatabaseTests.Add(t, "TrainingName", "T2")
+        r.AddTrainingToRole(DatabaseTests.Add(r, "RoleName", "R1"), t1)
         Dim fieldID As Integer = t.Customization.GetFieldID(level, ViewDataBase.ViewTypes.Training)
         t.Keywords.InsertKeyword(fieldID, "Basic")
         t.Keywords.InsertKeyword(fieldID, "Advanced")
-        Return path
+        Return ci.DatabasePath
     End Function
 
     Private ReadOnly _firstDate As Date = Training_Manager_3.My.Settings.FirstDate

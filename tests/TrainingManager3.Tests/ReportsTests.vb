@@ -13,31 +13,21 @@ Public Class ReportsTests
     ''' </summary>
     Private Shared ReadOnly Seeded As New Lazy(Of String)(
         Function()
-            Dim path As String = IO.Path.Combine(IO.Path.GetTempPath, Guid.NewGuid.ToString & ".tm3")
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "new_TrainingManagerMDB"), path)
-            Dim ci As New ConnectionInfo(path)
+            Dim ci As ConnectionInfo = DatabaseTests.NewDatabase()
             Dim e As New Employee(ci), t As New Training(ci), r As New Role(ci), te As New TrainingEvent(ci)
-            Dim ann As Integer = Add(e, "EmployeeName", "Ann & Co", "EmployeeEmail", "ann@example.org")
-            Add(e, "EmployeeName", "Bob")
-            Dim t1 As Integer = Add(t, "TrainingName", "T1", "ExpiresInDays", 365)
-            Dim r1 As Integer = Add(r, "RoleName", "R1")
+            Dim ann As Integer = DatabaseTests.Add(e, "EmployeeName", "Ann & Co", "EmployeeEmail", "ann@example.org")
+            DatabaseTests.Add(e, "EmployeeName", "Bob")
+            Dim t1 As Integer = DatabaseTests.Add(t, "TrainingName", "T1", "ExpiresInDays", 365)
+            Dim r1 As Integer = DatabaseTests.Add(r, "RoleName", "R1")
             r.AddTrainingToRole(r1, t1)
             r.AddEmployeeToRole(r1, ann)
             e.AddTraining(ann, t1, #1/2/2020#, #1/2/2021#, "")
-            Dim e1 As Integer = Add(te, "TrainingID", t1, "TrainingEventName", "E1", "TrainingEventDate", #3/4/2020#)
+            Dim e1 As Integer = DatabaseTests.Add(te, "TrainingID", t1, "TrainingEventName", "E1", "TrainingEventDate", #3/4/2020#)
             Dim attendees As DataSet = te.GetEmployees(e1)
             attendees.Tables(0).Rows.Add(ann, "Ann & Co")
             te.UpdateEmployees(e1, attendees)
-            Return path
+            Return ci.DatabasePath
         End Function)
-
-    Private Shared Function Add(ByVal view As ViewDataBase, ByVal ParamArray values() As Object) As Integer
-        Dim row As DataRow = view.GetRecord(0).Tables(0).NewRow
-        For i As Integer = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
-        Next
-        Return view.Insert(row)
-    End Function
 
     ''' <summary>
     ''' This thread's main window, loaded, with the seeded database open.
