@@ -105,6 +105,9 @@ Public Class AddEmployeeTrainingControl
         ByVal e As System.Windows.Forms.ItemCheckEventArgs) _
         Handles CheckedListBoxTraining.ItemCheck
         EnableControls()
+        If e.Index = Me.CheckedListBoxTraining.SelectedIndex Then
+            PanelDetails.Enabled = (e.NewValue = CheckState.Checked)
+        End If
 
         Me.DbDateTimePickerDateQualified.DataBindings.Clear()
         Me.DbDateTimePickerExpirationDate.DataBindings.Clear()
