@@ -108,10 +108,12 @@ Public Class Attachments
     Public Sub DeleteAttachment(ByVal attachmentID As Integer)
         ' The path is read before the row is deleted, since the lookup needs the row.
         Dim absoluteFilePath As String = GetAbsolutePath(attachmentID)
+        Dim strSharedQuery As String = String.Format("SELECT COUNT(*) FROM tblAttachments AS a INNER JOIN tblAttachments AS b ON a.RelativePath = b.RelativePath WHERE a.attachmentID = {0} AND b.attachmentID <> {0}", attachmentID)
+        Dim sharedCount As Integer = CInt(_dataHelper.ExecuteScalar(strSharedQuery))
         Dim strQuery As String = String.Format("Delete * from tblAttachments where attachmentID ={0}", attachmentID)
         Dim rowsAffected As Integer = _dataHelper.ExecuteNonQuery(strQuery)
-        ' The file is removed only when a row was deleted. A file already missing is ignored.
-        If rowsAffected > 0 Then
+        ' The file is removed only when a row was deleted and no other row names the same file. A file already missing is ignored.
+        If rowsAffected > 0 AndAlso sharedCount = 0 Then
             If Not String.IsNullOrEmpty(absoluteFilePath) AndAlso System.IO.File.Exists(absoluteFilePath) Then
                 System.IO.File.Delete(absoluteFilePath)
             End If
