@@ -28,7 +28,7 @@ Public Class FieldInfo
         _fieldLabel = fieldLabel
         _builtInField = builtInField
         _visible = visible
-        If IsNothing(datatype) Then
+        If datatype = OleDbType.Empty Then
             datatype = OleDbType.VarChar
         End If
         _dataType = datatype
