@@ -217,7 +217,7 @@ Public Class CustomQuery
     End Function
 
     ''' <summary>
-    ''' The name is cut to 255 characters. With a query ID of 0 this inserts a row and keeps the
+    ''' The name is cut to 255 characters. With a query ID of 0 or less this inserts a row and keeps the
     ''' returned ID; otherwise only the name is updated and ViewID stays as stored. OLE DB binds ?
     ''' placeholders by position, so parameter order must follow placeholder order.
     ''' </summary>
@@ -229,8 +229,8 @@ Public Class CustomQuery
         Dim params As New List(Of System.Data.OleDb.OleDbParameter)
         params.Add(New System.Data.OleDb.OleDbParameter("QueryName", queryName))
         params.Add(New System.Data.OleDb.OleDbParameter("ViewID", CInt(viewType)))
-        If _queryID = 0 Then
-            _queryName = queryName
+        _queryName = queryName
+        If _queryID <= 0 Then
             Dim sql As String = "INSERT INTO tblQuery (QueryName, ViewID) VALUES (?, ?)"
             _queryID = _datahelper.ExecuteInsertQuery(sql, params.ToArray())
         Else
@@ -246,7 +246,7 @@ Public Class CustomQuery
     Public Sub UpdateQueryItem(ByVal itemID As Integer, ByVal itemGroup As Integer, ByVal fieldName As String, _
         ByVal operatorType As Integer, ByVal value As String, ByVal upperValue As String)
 
-        If _queryID = 0 Then
+        If _queryID <= 0 Then
             UpdateQueryName("New Query", ViewDataBase.ViewTypes.Employee)
         End If
 
