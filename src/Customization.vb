@@ -72,6 +72,7 @@ Public Class Customization
       Dim v As Integer
       Dim max As Integer = 0
       For Each dRow As DataRow In dt.Rows
+        If Convert.IsDBNull(dRow.Item("ViewID")) Then Continue For
         v = CInt(dRow.Item("ViewID"))
         If v = viewID AndAlso CInt(dRow.Item("DisplayIndex")) > max Then max = CType(dRow.Item("DisplayIndex"), Integer)
       Next
