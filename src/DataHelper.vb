@@ -301,8 +301,9 @@ Public Class DataHelper
                 ' so it must run on the same open connection before it closes. The method then
                 ' returns that new id instead of the row count, or 0 when nothing was
                 ' inserted.
-                cmd = New OleDbCommand("SELECT @@IDENTITY", connection)
-                res = CInt(cmd.ExecuteScalar)
+                Using idCmd As New OleDbCommand("SELECT @@IDENTITY", connection)
+                    res = CInt(idCmd.ExecuteScalar)
+                End Using
             End If
             connection.Close()
         End Using
@@ -333,6 +334,9 @@ Public Class DataHelper
         Dim valueString As New StringBuilder
         Dim result As New OleDbCommand
         Dim param As OleDbParameter
+        If String.IsNullOrEmpty(tableName) Then
+            tableName = row.Table.TableName
+        End If
         For Each col As DataColumn In row.Table.Columns
             ' Autonumber columns, DBNull values and columns absent from the database table are
             ' skipped. A row whose values are all null therefore yields Nothing below.
@@ -358,10 +362,6 @@ Public Class DataHelper
             Return Nothing
         End If
 
-        If String.IsNullOrEmpty(tableName) Then
-            tableName = row.Table.TableName
-        End If
-
         sql.Insert(0, String.Format("INSERT INTO {0} (", tableName))
         sql.AppendFormat(") VALUES ({0})", valueString.ToString)
 
@@ -377,6 +377,9 @@ Public Class DataHelper
         Dim pkValue As String = Nothing
         Dim param As OleDbParameter
 
+        If String.IsNullOrEmpty(tableName) Then
+            tableName = row.Table.TableName
+        End If
         For Each col As DataColumn In row.Table.Columns
             Dim fieldName As String = col.ColumnName
             If Not IsValidTableColumn(tableName, fieldName) Then
@@ -404,10 +407,6 @@ Public Class DataHelper
                 result.Parameters.Add(param)
             End If
         Next
-
-        If String.IsNullOrEmpty(tableName) Then
-            tableName = row.Table.TableName
-        End If
 
         sql.Insert(0, String.Format("UPDATE {0} SET ", tableName))
         ' OLE DB parameters bind by position, not name, so the key parameter added last must
