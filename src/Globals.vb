@@ -95,7 +95,7 @@ Public Class MyGlobals
             tdes.Key = key
             tdes.Mode = CipherMode.ECB
             ' Convert the input string to a byte[]
-            bytes = ASCIIEncoding.ASCII.GetBytes(OriginalPassword)
+            bytes = Encoding.UTF8.GetBytes(OriginalPassword)
             ' Encrypt the input 
             encrypted = Convert.ToBase64String(tdes.CreateEncryptor.TransformFinalBlock(bytes, 0, bytes.Length))
             Return encrypted
@@ -119,7 +119,7 @@ Public Class MyGlobals
             ' Convert the Base64 input string to a byte[]
             bytes = Convert.FromBase64String(Hashedpassword)
             ' Decrypt the input
-            hash = ASCIIEncoding.ASCII.GetString(tdes.CreateDecryptor.TransformFinalBlock(bytes, 0, bytes.Length))
+            hash = Encoding.UTF8.GetString(tdes.CreateDecryptor.TransformFinalBlock(bytes, 0, bytes.Length))
             Return hash
         End If
         Return String.Empty
