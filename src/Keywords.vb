@@ -40,9 +40,9 @@ Public Class Keywords
             If Not IsNothing(row) Then
                 Select Case row.RowState
                     Case DataRowState.Added
-                        InsertKeyword(CInt(row.Item("FieldID")), row.Item("OptionValue").ToString)
+                        If InsertKeyword(CInt(row.Item("FieldID")), row.Item("OptionValue").ToString) > 0 Then i += 1
                     Case DataRowState.Deleted
-                        DeleteKeyword(CInt(row.Item("FieldID", DataRowVersion.Original)), row.Item("OptionValue", DataRowVersion.Original).ToString)
+                        i += DeleteKeyword(CInt(row.Item("FieldID", DataRowVersion.Original)), row.Item("OptionValue", DataRowVersion.Original).ToString)
                 End Select
             End If
         Next
