@@ -75,13 +75,21 @@ Public Class NavBar
         End Function
         Private Sub DrawTitleBar(ByVal g As Graphics, ByVal rect As Rectangle)
             Dim gripBmp As Image = StackRenderer.titleBarGripBmp
-            g.DrawLine(New Pen(titlebarColor1), rect.X, rect.Y, rect.X + rect.Width, rect.Y)
-            g.DrawLine(New Pen(titlebarColor2), rect.X, rect.Y + 1, rect.X + rect.Width, rect.Y + 1)
-            g.DrawLine(New Pen(titlebarColor3), rect.X, rect.Y + 2, rect.X + rect.Width, rect.Y + 2)
-            g.DrawLine(New Pen(titlebarColor4), rect.X, rect.Y + 3, rect.X + rect.Width, rect.Y + 3)
-            g.DrawLine(New Pen(titlebarColor5), rect.X, rect.Y + 4, rect.X + rect.Width, rect.Y + 4)
-            g.DrawLine(New Pen(titlebarColor6), rect.X, rect.Y + 5, rect.X + rect.Width, rect.Y + 5)
-            g.DrawLine(New Pen(titlebarColor7), rect.X, rect.Y + 6, rect.X + rect.Width, rect.Y + 6)
+            Using p As New Pen(titlebarColor1)
+                g.DrawLine(p, rect.X, rect.Y, rect.X + rect.Width, rect.Y)
+                p.Color = titlebarColor2
+                g.DrawLine(p, rect.X, rect.Y + 1, rect.X + rect.Width, rect.Y + 1)
+                p.Color = titlebarColor3
+                g.DrawLine(p, rect.X, rect.Y + 2, rect.X + rect.Width, rect.Y + 2)
+                p.Color = titlebarColor4
+                g.DrawLine(p, rect.X, rect.Y + 3, rect.X + rect.Width, rect.Y + 3)
+                p.Color = titlebarColor5
+                g.DrawLine(p, rect.X, rect.Y + 4, rect.X + rect.Width, rect.Y + 4)
+                p.Color = titlebarColor6
+                g.DrawLine(p, rect.X, rect.Y + 5, rect.X + rect.Width, rect.Y + 5)
+                p.Color = titlebarColor7
+                g.DrawLine(p, rect.X, rect.Y + 6, rect.X + rect.Width, rect.Y + 6)
+            End Using
             ' The grip is centred and drawn from the second row, so the first gradient row stays
             ' visible. For example, a 248-wide strip with a 30-wide image gives x = 124 - 15 =
             ' 109.
