@@ -308,19 +308,25 @@ Public Class Training
     ''' <param name="trainingID"></param>
     ''' <remarks></remarks>
     Public Overrides Sub Delete(ByVal trainingID As Integer)
-        ' Dependent rows are deleted first (events, then employee records) and the tblTraining row
-        ' last.
+        ' Dependent rows are deleted first (event employees, events, employee records, then role
+        ' links) and the tblTraining row last.
         Dim _ParentTable As String = "tblTrainingEvent"
         Dim _ChildTable As String = "tblEmployeeTraining"
         Dim _IDField As String = "TrainingID"
 
         Dim sqllist As New List(Of String)
 
+        ' remove the employees of those training events
+        sqllist.Add(String.Format("DELETE FROM tblTrainingEventEmployee WHERE TrainingEventID IN (SELECT TrainingEventID FROM {0} WHERE {1}={2})", _ParentTable, _IDField, trainingID))
+
         ' remove the training events for the training
         sqllist.Add(String.Format("DELETE FROM {0} WHERE {1}={2}", _ParentTable, _IDField, trainingID))
 
         ' remove the training record from employees who may have it
         sqllist.Add(String.Format("DELETE FROM {0} WHERE {1}={2}", _ChildTable, _IDField, trainingID))
+
+        ' remove the training from roles that require it
+        sqllist.Add(String.Format("DELETE FROM {0} WHERE {1}={2}", "tblRoleTraining", _IDField, trainingID))
 
         ' remove the training record from tblTraining
         sqllist.Add(String.Format("DELETE FROM {0} WHERE {1}={2}", "tblTraining", _IDField, trainingID))
