@@ -37,6 +37,7 @@ Public Class TrainingEventDetailsInfoPanel
                         HighlightDefaultTextBox()
                     Catch eAddNew As Exception
                         MsgBox(eAddNew.Message)
+                        Exit Sub
                     End Try
 
                     'Set fields
