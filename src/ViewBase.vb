@@ -305,7 +305,12 @@ Public Class ViewBase
                     'Delete current record
                     dataRow.Delete()
                     ' Delete only marks the row. Update writes the deletion to the database.
-                    GetViewDataBase.Update(dataRow.Table)
+                    Try
+                        GetViewDataBase.Update(dataRow.Table)
+                    Catch
+                        dataRow.RejectChanges()
+                        Throw
+                    End Try
                     _parentBindingSource.CurrencyManager.Position -= 1
                 End If
             Catch ex As Exception
@@ -361,18 +366,18 @@ Public Class ViewBase
 
         _viewDataBase = viewDataBase
 
-        'Load the screen if view was set
-        If Not IsNothing(viewDataBase) Then
-            ' The custom layout of the details panel is loaded before the first data refresh.
-            LoadCustomLayout()
-            RefreshData()
-        End If
-
         'Create binding source if view is training status
         If Not IsNothing(viewDataBase) Then
             If viewDataBase.ViewType = ViewDataBase.ViewTypes.TrainingStatus Then
                 ResetBindingSource()
             End If
+        End If
+
+        'Load the screen if view was set
+        If Not IsNothing(viewDataBase) Then
+            ' The custom layout of the details panel is loaded before the first data refresh.
+            LoadCustomLayout()
+            RefreshData()
         End If
 
 
@@ -577,7 +582,8 @@ Public Class ViewBase
             ' Only visible fields that also exist as columns in the first table are printed.
             If field.Value.Visible Then
                 'Check if the field is available in the dataset retrieved
-                If ds.Tables(0).Columns.Contains(field.Value.ColumnName) Then
+                If Not IsNothing(ds) AndAlso ds.Tables.Count > 0 AndAlso _
+                    ds.Tables(0).Columns.Contains(field.Value.ColumnName) Then
                     list.Add(New RDL.RdlFieldInfo(field.Value.ColumnName, _
                         field.Value.FieldLabel, True, 2))
                 End If
