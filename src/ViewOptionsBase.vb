@@ -135,8 +135,11 @@ Public Class ViewOptionsBase
     Friend Sub RefreshOptionsData()
         ' Suppresses the change events raised while LoadOptions sets control values.
         _initializing = True
-        LoadOptions()
-        _initializing = False
+        Try
+            LoadOptions()
+        Finally
+            _initializing = False
+        End Try
     End Sub
 
     Protected Overridable Sub LoadOptions()
