@@ -22,6 +22,7 @@ Public Class frmAddTrainingEmployees
             ds = MyGlobals.Training.GetEmployeesWithoutTraining(_trainingID)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         If (Not IsNothing(ds)) Then
