@@ -52,7 +52,7 @@ Public Class frmEditEmployeeTraining
 
         If Convert.IsDBNull(row("DateQualified")) Then
             ' set the date qualified to today
-            row("DateQualified") = Now.Date
+            DbDateTimePickerDateQualified.Value = Now.Date
         End If
 
         If Convert.IsDBNull(DbDateTimePickerDateQualified.Value) Then
