@@ -43,6 +43,7 @@ Public Class frmEditTrainingEvent
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
