@@ -88,9 +88,9 @@ Public Class frmKeywordMaintenance
 
     Private Sub frmKeywordMaintenance_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 
-        ' KeyPreview is on, so Delete removes the selected entry whichever control has focus, text
-        ' boxes included.
-        If e.KeyCode = Keys.Delete Then
+        ' KeyPreview is on, so Delete removes the selected entry whichever control has focus, except
+        ' while a text box has focus.
+        If e.KeyCode = Keys.Delete AndAlso Not TypeOf Me.ActiveControl Is TextBoxBase Then
             DeleteSelectedItem()
         End If
 
@@ -186,13 +186,13 @@ Public Class frmKeywordMaintenance
         _modifiedKeyword = txtModifyDelete.Text
         selectedRow = CType(ListBoxKeywords.SelectedItem, DataRowView)
 
-        If Not (IsNothing(selectedRow)) Then
-            selectedRow.Delete()
-        End If
-
         modified = ModifiedKeyword
         If (String.IsNullOrEmpty(modified)) Then
             Exit Sub
+        End If
+
+        If Not (IsNothing(selectedRow)) Then
+            selectedRow.Delete()
         End If
 
         ' The deleted row has left the view, so re-entering the same text adds it again.
