@@ -238,7 +238,6 @@ Partial Class frmMain
         '
         Me.mnuEdit.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuSaveChanges, Me.ToolStripSeparator4, Me.mnuUndo, Me.toolStripSeparator3, Me.mnuCut, Me.mnuCopy, Me.mnuPaste, Me.mnuSelectAll, Me.ToolStripSeparator1, Me.mnuAddEmployee, Me.mnuDeleteEmployee, Me.mnuAddTraining, Me.mnuDeleteTraining, Me.mnuAddRole, Me.mnuDeleteRole, Me.mnuAddTrainingEvent, Me.mnuDeleteTrainingEvent})
         Me.mnuEdit.Name = "mnuEdit"
-        Me.mnuEdit.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuEdit.Size = New System.Drawing.Size(37, 20)
         Me.mnuEdit.Text = "&Edit"
         '
