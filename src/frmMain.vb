@@ -506,6 +506,7 @@ Public Class frmMain
                 loaded = True
                 result = True
             Catch ex As Exception
+                Me.ResumeLayout()
                 SetStatus(Nothing)
                 ' On any load failure the views are reset to no database, so no view keeps a
                 ' partly loaded data object. The menus below are then hidden.
