@@ -83,6 +83,8 @@ Public Class frmQueryDetails
                 fieldName = row("Fieldname").ToString
                 If Not Convert.IsDBNull(row("OperatorType")) Then
                     operatorType = CInt(row("OperatorType"))
+                Else
+                    operatorType = 0
                 End If
                 queryValue = row("QueryItemValue").ToString
 
