@@ -166,6 +166,10 @@ Public Class frmUpgrade
             Dim ciOld As New ConnectionInfo(oldFileName)
 
             Dim configRow As DataRow = Me.GetOldConfigRow(ciOld)
+            If configRow Is Nothing Then
+                Me.SetStatus(Nothing)
+                Return String.Empty
+            End If
 
             Me.UpdateTraining(ciOld, ciNew, configRow)
             Me.UpdateEmployees(ciOld, ciNew, configRow)
