@@ -10,21 +10,24 @@ Public Class DBNumberPicker
         ' stops that nested call.
         If _flagging Then Exit Sub
         _flagging = True
-        If IsDBNull(val) OrElse IsNothing(val) Then
-            _isNull = True
-            ' A blank value shows as 0. This throws ArgumentOutOfRangeException if 0 lies outside
-            ' Minimum..Maximum.
-            MyBase.Value = 0
-        ElseIf IsNumeric(val) Then
-            _isNull = False
-            ' Non-numeric input leaves the state unchanged.
-            MyBase.Value = CType(val, Decimal)
-        End If
-        ' As in the date picker, the value goes straight into the bound row.
-        For Each bnd As Binding In Me.DataBindings
-            bnd.WriteValue()
-        Next
-        _flagging = False
+        Try
+            If IsDBNull(val) OrElse IsNothing(val) Then
+                _isNull = True
+                ' A blank value shows as 0. This throws ArgumentOutOfRangeException if 0 lies outside
+                ' Minimum..Maximum.
+                MyBase.Value = 0
+            ElseIf IsNumeric(val) Then
+                _isNull = False
+                ' Non-numeric input leaves the state unchanged.
+                MyBase.Value = CType(val, Decimal)
+            End If
+            ' As in the date picker, the value goes straight into the bound row.
+            For Each bnd As Binding In Me.DataBindings
+                bnd.WriteValue()
+            Next
+        Finally
+            _flagging = False
+        End Try
     End Sub
     Public Overloads Property Value() As Object
         Get
