@@ -52,6 +52,10 @@ Public Class AttachmentsTests
         Dim copy As String = attachments.GetAbsolutePath(CInt(row("AttachmentID")))
         Assert.Equal(IO.Path.Combine(folder, "TrainingEvent", "7", "sign in.txt"), copy)
         Assert.Equal("sheet", IO.File.ReadAllText(copy))
+        ' The same file attached twice shares one copy, which stays while a row still names it.
+        attachments.AddAttachment(7, ViewDataBase.ViewTypes.TrainingEvent, source)
+        attachments.DeleteAttachment(CInt(attachments.GetAttachmentList(7, ViewDataBase.ViewTypes.TrainingEvent).Tables(0).Rows(1)("AttachmentID")))
+        Assert.True(IO.File.Exists(copy))
 
         attachments.DeleteAttachment(CInt(row("AttachmentID")))
         Assert.False(IO.File.Exists(copy))

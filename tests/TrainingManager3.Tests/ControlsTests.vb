@@ -120,6 +120,23 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
+    Public Sub AddEmployeeTraining_TheTickedCourseTakesItsDatesAndIsSaved()
+        Dim emp As Integer = DatabaseTests.Add(MyGlobals.Employee, "EmployeeName", "Ann")
+        Using f As New frmAddEmployeeTraining
+            f.LoadDialog(emp, "Ann")
+            f.Show()
+            f.btnSelect.PerformClick()
+            Dim c As AddEmployeeTrainingControl = f.AddEmployeeTrainingControl1
+            c.CheckedListBoxTraining.SetItemChecked(0, True)
+            Assert.True(c.PanelDetails.Enabled)
+            c.DbDateTimePickerDateQualified.Value = Date.Today
+            f.btnOK.PerformClick()
+        End Using
+        Dim row As DataRow = MyGlobals.Employee.GetEmployeeTraining(emp, _t1).Tables(0).Rows(0)
+        Assert.Equal(Date.Today, row("DateQualified"))
+    End Sub
+
+    <Fact>
     Public Sub KeywordCombo_ListsTheFieldsKeywordsAndShowsTheRecordsValue()
         Dim combo As hgComboBox = KeywordCombo(_main.TrainingView1)
         Assert.Equal({"Basic", "Advanced"}, combo.ComboBox1.Items.Cast(Of String))
@@ -130,7 +147,13 @@ Public Class ControlsTests
     Public Sub KeywordCombo_EditListButton_AddsAKeywordToTheField()
         Dim v As TrainingView = _main.TrainingView1
         Dim combo As hgComboBox = KeywordCombo(v)
+        ' Modify with an empty text, and Delete pressed in a text box, keep the selected keyword.
         Answering(Of frmKeywordMaintenance)(Sub(f)
+                                                f.ListBoxKeywords.SelectedIndex = 0
+                                                f.txtModifyDelete.Text = ""
+                                                f.btnModify.PerformClick()
+                                                f.ActiveControl = f.txtNewKeyword
+                                                f.GetType.GetMethod("frmKeywordMaintenance_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, New KeyEventArgs(Keys.Delete)})
                                                 f.txtNewKeyword.Text = "Expert"
                                                 f.btnAdd.PerformClick()
                                                 f.Close()

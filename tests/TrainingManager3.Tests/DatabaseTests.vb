@@ -236,6 +236,8 @@ Public Class DatabaseTests
         Next
         t.Delete(tr)
         Assert.Equal(0, Count(ci, "SELECT count(0) FROM tblTrainingEvent") + Count(ci, "SELECT count(0) FROM tblTraining"))
+        Assert.Equal(0, Count(ci, "SELECT count(0) FROM tblRoleTraining"))
+        r.AddTrainingToRole(role, Add(t, "TrainingName", "Crane"))
         r.Delete(role)
         Assert.Equal(0, Count(ci, "SELECT count(0) FROM tblRoleTraining") + Count(ci, "SELECT count(0) FROM tblRole"))
     End Sub
