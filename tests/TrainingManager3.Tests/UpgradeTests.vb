@@ -1,5 +1,5 @@
 ''' <summary>
-''' File > Upgrade database: a version-2 file written here (gaps/db.md §4.4) converted through frmUpgrade.
+''' File > Upgrade database: a version-2 file written here converted through frmUpgrade.
 ''' </summary>
 Public Class UpgradeTests
 
