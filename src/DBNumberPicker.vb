@@ -43,4 +43,18 @@ Public Class DBNumberPicker
     Private Sub my_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ValueChanged
         SetDBValue(CType(sender, NumericUpDown).Value)
     End Sub
+    ''' <summary>
+    ''' A blank value already shows as 0, so typing 0 over it raises no ValueChanged: the typed
+    ''' number is taken here.
+    ''' </summary>
+    Protected Overrides Sub ValidateEditText()
+        Dim typedOverNull As Boolean = _isNull AndAlso UserEdit AndAlso IsNumeric(Text)
+        MyBase.ValidateEditText()
+        If typedOverNull AndAlso _isNull Then SetDBValue(MyBase.Value)
+    End Sub
+    Protected Overrides Sub OnLostFocus(ByVal e As System.EventArgs)
+        ' Mono parses typed text on leaving without ValidateEditText, so it is called here.
+        If UserEdit Then ValidateEditText()
+        MyBase.OnLostFocus(e)
+    End Sub
 End Class

@@ -54,7 +54,7 @@ Public Class CustomizationTests
 
     ''' <summary>
     ''' The details panel's number editor puts a changed value into the record at once: Save does
-    ''' not wait for the editor to lose the focus.
+    ''' not wait for the editor to lose the focus. A 0 typed over a blank value is kept too.
     ''' </summary>
     <Fact>
     Public Sub NumberEditor_WritesItsValueIntoTheRecord()
@@ -69,8 +69,18 @@ Public Class CustomizationTests
             f.Controls.Add(layout)
             Customization.LoadCustomLayout(layout, tr, bs)
             f.Show()
-            layout.Controls.OfType(Of DBNumberPicker).Single.Value = 30D
+            Dim picker As DBNumberPicker = layout.Controls.OfType(Of DBNumberPicker).Single
+            picker.Value = 30D
             Assert.Equal(30D, CDec(ds.Tables(0).Rows(0)("ExpiresInDays")))
+            ' A blank shows as 0; typing 0 over it and leaving still stores 0.
+            picker.Value = DBNull.Value
+            Assert.True(IsDBNull(ds.Tables(0).Rows(0)("ExpiresInDays")))
+            Dim box As TextBox = picker.Controls.OfType(Of TextBox).Single
+            picker.Focus()
+            box.Text = ""
+            box.Text = "0"
+            layout.Controls(0).Focus()
+            Assert.Equal(0D, CDec(ds.Tables(0).Rows(0)("ExpiresInDays")))
         End Using
     End Sub
 
